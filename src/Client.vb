@@ -14,8 +14,8 @@ Public Class Client
     Private Shared Property SessionTimeOut As Int16 = 10
 
     ' Dados normais
-    Private Shared Property Password As String = Configuration.ConfigurationManager.AppSettings("Envialia.Password")
-    Private Shared Property URL_Base As String = Configuration.ConfigurationManager.AppSettings("Envialia.URL_Base")
+    Private Shared Property Password As String = System.Configuration.ConfigurationManager.AppSettings("Envialia.Password")
+    Private Shared Property URL_Base As String = System.Configuration.ConfigurationManager.AppSettings("Envialia.URL_Base")
     ''' <summary>
     ''' Used to parse D_FEC_HORA_ALTA values. The pattern reads month before day, with a time part.
     ''' </summary>
@@ -757,7 +757,7 @@ Public Class Client
             End Using
         End Using
     End Function
-    Public Shared Sub Detalhes(ByVal Carta_Porte_Ext As Load_Transportes_Data.Apoio.DAL.Carta_Porte_Referencia)
+    Public Shared Function Detalhes(ByVal Carta_Porte_Ext As Load_Transportes_Data.Apoio.DAL.Carta_Porte_Referencia) As Xml.XmlDocument
         Using Serv As New srWebService.WebServServiceClient
 
             Dim Req As New srWebService.ConsEnvioRequest
@@ -771,10 +771,11 @@ Public Class Client
             If Not Rsp Is Nothing AndAlso Not String.IsNullOrEmpty(Rsp.strEnvio) Then
                 Dim Document = New Xml.XmlDocument
                 Document.LoadXml(Rsp.strEnvio)
+                Return Document
             End If
         End Using
-    End Sub
-    Public Shared Sub EnviosDia(ByVal Carta_Porte_Ext As Load_Transportes_Data.Apoio.DAL.Carta_Porte_Referencia, ByVal Dia As Date)
+    End Function
+    Public Shared Function EnviosDia(ByVal Carta_Porte_Ext As Load_Transportes_Data.Apoio.DAL.Carta_Porte_Referencia, ByVal Dia As Date) As Xml.XmlDocument
         Using Serv As New srWebService.WebServServiceClient
 
             Dim Req As New srWebService.InfEnviosRequest
@@ -786,9 +787,10 @@ Public Class Client
             If Not Rsp Is Nothing AndAlso Not String.IsNullOrEmpty(Rsp.strInfEnvios) Then
                 Dim Document = New Xml.XmlDocument
                 Document.LoadXml(Rsp.strInfEnvios)
+                Return Document
             End If
         End Using
-    End Sub
+    End Function
     ''' <summary>
     ''' Uses a fixed agency and client. Every date and time field is set to the current moment plus
     ''' one day, with service "24". Returns the pickup code, or Nothing when there is no response.

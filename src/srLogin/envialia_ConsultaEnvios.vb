@@ -335,6 +335,23 @@ Namespace srLogin
         End Sub
     End Class
     
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ServiceModel.ServiceContractAttribute(ConfigurationName:="srLogin.LoginWSService")>  _
+    Public Interface LoginWSService
+        
+        <System.ServiceModel.OperationContractAttribute(Action:="urn:LoginWSService#Login", ReplyAction:="urn:LoginWSService#LoginResponse"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+        Function Login(ByVal request As Envialia.srLogin.LoginRequest) As Envialia.srLogin.LoginResponse
+        
+        <System.ServiceModel.OperationContractAttribute(Action:="urn:LoginWSService#LoginCli", ReplyAction:="urn:LoginWSService#LoginCliResponse"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+        Function LoginCli(ByVal request As Envialia.srLogin.LoginCliRequest) As Envialia.srLogin.LoginCliResponse
+        
+        <System.ServiceModel.OperationContractAttribute(Action:="urn:LoginWSService#LoginDep", ReplyAction:="urn:LoginWSService#LoginDepResponse"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+        Function LoginDep(ByVal request As Envialia.srLogin.LoginDepRequest) As Envialia.srLogin.LoginDepResponse
+    End Interface
+    
     ''' <summary>
     ''' Each instance owns a channel to the service. Call Close when done, or Abort after a failed
     ''' call, because closing a faulted channel throws.
