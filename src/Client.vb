@@ -749,9 +749,9 @@ Public Class Client
                             cb.AddTemplate(page, 0, -doc.PageSize.Height / 2)
                         Next
                         ' Closing the document writes the PDF trailer, so this must happen before
-                        ' the stream buffer is read.
+                        ' the stream's bytes are read.
                         doc.Close()
-                        Return Convert.ToBase64String(ms.GetBuffer())
+                        Return Convert.ToBase64String(ms.ToArray())
                     End Using
                 End Using
             End Using

@@ -21,7 +21,7 @@ Public Class LinkFinder
 
         ' 1.
         ' Find all matches in file.
-        Dim m1 As MatchCollection = Regex.Matches(file, "(<img.*?>.*?>)", RegexOptions.Singleline)
+        Dim m1 As MatchCollection = Regex.Matches(file, "(<img.*?>(?:(?!<img)[^>])*>?)", RegexOptions.Singleline)
         Dim m As Match
 
         ' 2.

@@ -29,6 +29,10 @@ Public Class ConversionTests
         Assert.Equal("Firma", Links(0).Text)
         Assert.Null(Links(1).Href)
         Assert.Equal("Outra", Links(1).Text)
+
+        Links = LinkFinder.Find("<img src=""logo.png""><img src=""imagen/b.jpg"">")
+        Assert.Equal(2, Links.Count)
+        Assert.Equal("imagen/b.jpg", Links(1).Href)
     End Sub
 
     <Fact>
@@ -45,7 +49,9 @@ Public Class ConversionTests
             Source = Convert.ToBase64String(Ms.ToArray)
         End Using
 
-        Dim Reader As New iTextSharp.text.pdf.PdfReader(Convert.FromBase64String(Client.ScaleToPrint(Source)))
+        Dim Bytes = Convert.FromBase64String(Client.ScaleToPrint(Source))
+        Assert.EndsWith("%%EOF", Text.Encoding.ASCII.GetString(Bytes).TrimEnd())
+        Dim Reader As New iTextSharp.text.pdf.PdfReader(Bytes)
         Assert.Equal(2, Reader.NumberOfPages)
         For Page = 1 To 2
             Assert.Equal(432.0F, Reader.GetPageSize(Page).Width)
