@@ -66,11 +66,11 @@ Public Class Client
                 Req.ROClientIDHeader.ID = Login(Carta_Porte_Ext.Agencia, Carta_Porte_Ext.Cliente)
                 Req.strAlbaran = Carta_Porte_Ext.Carta_Porte
 
-                Dim CP As srWebService.ConsEnvPODDigResponse = Serv.ConsEnvPODDig(Req)
+                Dim Rsp As srWebService.ConsEnvPODDigResponse = Serv.ConsEnvPODDig(Req)
 
-                If Not String.IsNullOrEmpty(CP.strURLEnvPODDig) Then
-                    If CP.strURLEnvPODDig.ToUpper.IndexOf("HTTP://") <> -1 Then
-                        Dim URL As String = CP.strURLEnvPODDig
+                If Not String.IsNullOrEmpty(Rsp.strURLEnvPODDig) Then
+                    If Rsp.strURLEnvPODDig.ToUpper.IndexOf("HTTP://") <> -1 Then
+                        Dim URL As String = Rsp.strURLEnvPODDig
                         URL = URL.Substring(URL.ToUpper.IndexOf("HTTP://"))
                         ' Ends the URL at the first quote followed by '/'. If that pair is absent,
                         ' IndexOf gives -1 and Substring throws.
@@ -742,8 +742,7 @@ Public Class Client
                     Using writer = iTextSharp.text.pdf.PdfWriter.GetInstance(doc, ms)
                         doc.Open()
                         Dim cb As iTextSharp.text.pdf.PdfContentByte = writer.DirectContent
-                        Dim nPages As Integer = rdr.NumberOfPages
-                        For i = 1 To nPages
+                        For i = 1 To rdr.NumberOfPages
                             Dim page As iTextSharp.text.pdf.PdfImportedPage = writer.GetImportedPage(rdr, i)
                             doc.NewPage()
                             cb.AddTemplate(page, 0, -doc.PageSize.Height / 2)
